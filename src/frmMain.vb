@@ -131,7 +131,7 @@ Public Class frmMain
     End Sub
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
-        FRM_NED.ShowDialog()
+        FrmCloseYesNo.ShowDialog()
     End Sub
 
     Private Sub PictureBox4_Click(sender As Object, e As EventArgs) Handles PictureBox4.Click
