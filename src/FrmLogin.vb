@@ -39,7 +39,7 @@ Public Class FrmLogin
         dlg.ShowDialog()
     End Sub
 
-    Private Sub btnLogin_Click(sender As Object, e As EventArgs)
+    Private Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
 
         Try
 
@@ -90,14 +90,14 @@ Public Class FrmLogin
 
     End Sub
 
-    Private Sub txtusername_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtusername_KeyDown(sender As Object, e As KeyEventArgs) Handles txtusername.KeyDown
 
         If e.KeyData = Keys.Enter Then
             txtpassword.Focus()
         End If
     End Sub
 
-    Private Sub txtpassword_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub txtpassword_KeyDown(sender As Object, e As KeyEventArgs) Handles txtpassword.KeyDown
         If e.KeyData = Keys.Enter Then
             btnLogin.PerformClick()
         End If
