@@ -318,10 +318,10 @@ Partial Class FrmLogin
         Me.pnlMain.Controls.Add(Me.lblMainName)
         Me.pnlMain.Controls.Add(Me.btnMinimuz)
         Me.pnlMain.Controls.Add(Me.btnExit)
-        Me.pnlMain.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlMain.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlMain.Location = New System.Drawing.Point(0, 0)
         Me.pnlMain.Name = "pnlMain"
-        Me.pnlMain.Size = New System.Drawing.Size(1146, 456)
+        Me.pnlMain.Size = New System.Drawing.Size(1146, 35)
         Me.pnlMain.TabIndex = 61
         '
         'lblMainName
