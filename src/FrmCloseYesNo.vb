@@ -14,6 +14,9 @@ Public Class FrmCloseYesNo
     End Sub
 
     Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        ' The dialog result ends ShowDialog: under Mono, a dialog that is only hidden leaves the
+        ' other windows disabled.
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
 

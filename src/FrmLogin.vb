@@ -34,6 +34,15 @@ Public Class FrmLogin
         txtusername.Select()
     End Sub
 
+    Private Sub FrmLogin_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        ' Mono stacks the controls that follow the hidden pictures over the others, and the
+        ' background picture then covers the password box and the buttons: stack them again,
+        ' in their order, each brought to the front from the last to the first.
+        For i As Integer = 1 To panel9.Controls.Count
+            panel9.Controls(panel9.Controls.Count - 1).BringToFront()
+        Next
+    End Sub
+
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         Dim dlg As New FrmCloseYesNo
         dlg.ShowDialog()

@@ -102,6 +102,8 @@ Public Class frmMain
     Public Sub switechpanel(panel As Form)
         Panel1.Controls.Clear()
         panel.TopLevel = False
+        ' Its top left corner is the panel's: Mono would otherwise centre it on the screen.
+        panel.StartPosition = FormStartPosition.Manual
         Panel1.Controls.Add(panel)
         panel.Show()
     End Sub
