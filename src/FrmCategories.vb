@@ -126,6 +126,7 @@ Public Class FrmCategories
     Private Sub btnSeachCategoryToEdit_Click(sender As Object, e As EventArgs) Handles btnSeachCategoryToEdit.Click
         Dim Frm As New frmSearchNumber
         Frm.ShowDialog()
+        Frm.Dispose()
         txtEditCategoryNumber.Text = CatNo
         txtEditCategoryName.Text = CatName
         OpenButton()
@@ -145,6 +146,7 @@ Public Class FrmCategories
     Private Sub btnCatSearchByNum_Click(sender As Object, e As EventArgs) Handles btnCatSearchByNum.Click
         Dim Frm As New frmSearchNumber
         frm.ShowDialog()
+        frm.Dispose()
         dgvCatSearch.DataSource = DB.GetData("Select * from Category Where Category_Number = " & CatNo.ToString)
     End Sub
     Private Sub ShowCategorySearch()
@@ -171,6 +173,7 @@ Public Class FrmCategories
     Private Sub btnSearchByNumDelCat_Click(sender As Object, e As EventArgs) Handles btnSearchByNumDelCat.Click
         Dim frm As New frmSearchNumber
         frm.ShowDialog()
+        frm.Dispose()
         txtCatNoDel.Text = CatNo
         txtCatNameDel.Text = CatName
         OpenButtonDelete()

@@ -46,6 +46,7 @@ Public Class FrmLogin
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         Dim dlg As New FrmCloseYesNo
         dlg.ShowDialog()
+        dlg.Dispose()
     End Sub
 
     Private Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
