@@ -18,8 +18,9 @@ Public Class frmMain
 
     Private Sub lblProgramName_DoubleClick(sender As Object, e As EventArgs) Handles lblProgramName.DoubleClick
         ' txthid starts hidden with zero width. Double-clicking the label shows it at a fixed
-        ' point and gives it focus.
+        ' point, in front of Panel1 that covers that point, and gives it focus.
         txthid.Visible = True
+        txthid.BringToFront()
         txthid.Location = New Point(985, 479)
         txthid.Size = New Size(100, 100)
         txthid.Select()

@@ -44,6 +44,7 @@ Public Class MainTests
                    Dim hidden As TextBox = Find(Of TextBox)(window, "txthid")
                    Raise(Find(Of Label)(window, "lblProgramName"), "OnDoubleClick", EventArgs.Empty)
                    Assert.True(hidden.Visible)
+                   Assert.Equal(0, window.Controls.GetChildIndex(hidden))
                    Assert.Equal({"من الافضل أغلاق البرنامج من زر الأغلاق لتجنب حدوث مشاكل"}, Answer(AddressOf window.Close))
                    Assert.True(window.Visible)
                    Click(Find(Of PictureBox)(window, "PictureBox4"))
