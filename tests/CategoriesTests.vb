@@ -70,6 +70,8 @@ Public Class CategoriesTests
                    Assert.False(edit.Enabled)
                    Assert.Equal({"من فضلك قم بإدخال رقم التصنيف", "لا يوجد تصنيف بهذا الرقم"}, SearchByNumber(Find(Of Button)(screen, "btnSeachCategoryToEdit"), "", "9", "1"))
                    Assert.Equal("1 مشروبات", number.Text & " " & name.Text)
+                   GC.Collect()
+                   GC.WaitForPendingFinalizers()
                    Assert.True(edit.Enabled)
                End Sub)
     End Sub

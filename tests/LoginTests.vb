@@ -93,6 +93,8 @@ Public Class LoginTests
                                         Find(Of Button)(dialog, "btnCancel").PerformClick()
                                     End Sub)
                    Assert.True(faded)
+                   GC.Collect()
+                   GC.WaitForPendingFinalizers()
                    Assert.Equal({"من الافضل أغلاق البرنامج من زر الأغلاق لتجنب حدوث مشاكل"}, Answer(AddressOf window.Close))
                    Assert.True(window.Visible)
                End Sub)

@@ -6,6 +6,7 @@ Public Class MainTests
                        Dim shown As Form = OpenScreen(screen.Item1)
                        Assert.Equal(screen.Item2, shown.Name)
                        Assert.True(shown.Visible)
+                       Assert.Equal(Drawing.Point.Empty, shown.Location)
                    Next
                End Sub)
     End Sub
