@@ -9,6 +9,7 @@ Imports System.Threading
 Module Ui
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private ReadOnly uiThread As Thread = StartUiThread()
+    ' Mono shows a message box as a form of its own, which keeps the message in a private field.
     Private ReadOnly messageText As FieldInfo = GetType(MessageBox).GetNestedType("MessageBoxForm", BindingFlags.NonPublic).GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     Private Function StartUiThread() As Thread
