@@ -53,14 +53,14 @@ Public Class FrmLogin
 
         Try
 
-            Dim userName As String = txtusername.Text.Replace("'", "''")
-            Dim userPassword As String = txtpassword.Text.Replace("'", "''")
+            Dim userName As String = txtusername.Text
+            Dim userPassword As String = txtpassword.Text
 
-            Dim dtData As DataTable = DB.GetData("Select * from Login_Secure where User_Name='" & userName & "' and User_Password ='" & userPassword & "' ")
+            Dim dtData As DataTable = DB.GetData("Select * from Login_Secure where User_Name=@p0 and User_Password =@p1", userName, userPassword)
 
-            Dim dtUserCheck As DataTable = DB.GetData("Select User_Name From Login_Secure where User_Name ='" & userName & "'")
+            Dim dtUserCheck As DataTable = DB.GetData("Select User_Name From Login_Secure where User_Name =@p0", userName)
 
-            Dim dtPassCheck As DataTable = DB.GetData("Select User_Password From Login_Secure where User_Password = '" & userPassword & "' and User_Name= '" & userName & "'")
+            Dim dtPassCheck As DataTable = DB.GetData("Select User_Password From Login_Secure where User_Password = @p0 and User_Name= @p1", userPassword, userName)
 
             If String.IsNullOrEmpty(txtusername.Text) = True Then
 
@@ -134,14 +134,14 @@ Public Class FrmLogin
 
         Try
 
-            Dim userName As String = txtusername.Text.Replace("'", "''")
-            Dim userPassword As String = txtpassword.Text.Replace("'", "''")
+            Dim userName As String = txtusername.Text
+            Dim userPassword As String = txtpassword.Text
 
-            Dim dtData As DataTable = DB.GetData("Select * from Login_Secure where User_Name='" & userName & "' and User_Password ='" & userPassword & "' ")
+            Dim dtData As DataTable = DB.GetData("Select * from Login_Secure where User_Name=@p0 and User_Password =@p1", userName, userPassword)
 
-            Dim dtUserCheck As DataTable = DB.GetData("Select User_Name From Login_Secure where User_Name ='" & userName & "'")
+            Dim dtUserCheck As DataTable = DB.GetData("Select User_Name From Login_Secure where User_Name =@p0", userName)
 
-            Dim dtPassCheck As DataTable = DB.GetData("Select User_Password From Login_Secure where User_Password = '" & userPassword & "' and User_Name= '" & userName & "'")
+            Dim dtPassCheck As DataTable = DB.GetData("Select User_Password From Login_Secure where User_Password = @p0 and User_Name= @p1", userPassword, userName)
 
             If String.IsNullOrEmpty(txtusername.Text) = True Then
 
@@ -185,14 +185,14 @@ Public Class FrmLogin
 
         Try
 
-            Dim userName As String = txtusername.Text.Replace("'", "''")
-            Dim userPassword As String = txtpassword.Text.Replace("'", "''")
+            Dim userName As String = txtusername.Text
+            Dim userPassword As String = txtpassword.Text
 
-            Dim dtData As DataTable = DB.GetData("Select * from Login_Secure where User_Name='" & userName & "' and User_Password ='" & userPassword & "' ")
+            Dim dtData As DataTable = DB.GetData("Select * from Login_Secure where User_Name=@p0 and User_Password =@p1", userName, userPassword)
 
-            Dim dtUserCheck As DataTable = DB.GetData("Select User_Name From Login_Secure where User_Name ='" & userName & "'")
+            Dim dtUserCheck As DataTable = DB.GetData("Select User_Name From Login_Secure where User_Name =@p0", userName)
 
-            Dim dtPassCheck As DataTable = DB.GetData("Select User_Password From Login_Secure where User_Password = '" & userPassword & "' and User_Name= '" & userName & "'")
+            Dim dtPassCheck As DataTable = DB.GetData("Select User_Password From Login_Secure where User_Password = @p0 and User_Name= @p1", userPassword, userName)
 
             If String.IsNullOrEmpty(txtusername.Text) = True Then
 

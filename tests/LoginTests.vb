@@ -8,6 +8,9 @@ Public Class LoginTests
                    Assert.Equal(before + 1, Application.OpenForms.Cast(Of Form).Count(Function(f) f.Name = "frmMain" AndAlso f.Visible))
                    Assert.False(window.Visible)
                    Assert.Equal("admin", UserNameLogin)
+                   Sql("REPLACE INTO Login_Secure VALUES (@p0, @p1)", "clerk", "it's\")
+                   Assert.Empty(LogIn("clerk", "it's\"))
+                   Assert.Equal("clerk", UserNameLogin)
                End Sub)
     End Sub
 
