@@ -125,10 +125,13 @@ Public Class frmMain
 
     Private Sub btnhome_Click(sender As Object, e As EventArgs) Handles btnhome.Click
 
-        ' Home shows a new main window and hides this one rather than emptying Panel1.
+        ' Home shows a new main window and disposes of this one rather than emptying Panel1. The
+        ' screen in Panel1 is taken out first, so that it is not disposed with this window.
         Dim nam As New frmMain
         nam.Show()
         Me.Hide()
+        Panel1.Controls.Clear()
+        Me.Dispose()
 
 
     End Sub

@@ -12,12 +12,16 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub HomeOpensANewMainWindowAndHidesThisOne()
+    Public Sub HomeOpensANewMainWindowAndDisposesOfThisOne()
         Ui.Run(Sub()
+                   Dim screen As Form = OpenScreen("btnCategories")
                    Dim window As Form = MainWindow()
                    Find(Of Button)(window, "btnhome").PerformClick()
-                   Assert.False(window.Visible)
-                   Assert.NotSame(window, OpenForm("frmMain"))
+                   Assert.True(window.IsDisposed)
+                   Dim home As Form = OpenForm("frmMain")
+                   Assert.NotSame(window, home)
+                   DirectCast(home.Controls("Panel2").Controls("btnCategories"), Button).PerformClick()
+                   Assert.Same(screen, home.Controls("Panel1").Controls(0))
                End Sub)
     End Sub
 
