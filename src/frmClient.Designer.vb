@@ -23,7 +23,7 @@ Partial Class frmClient
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.pnlMain = New System.Windows.Forms.Panel()
-        Me.pictureBosdsx1 = New System.Windows.Forms.PictureBox()
+        Me.pictureBox1 = New System.Windows.Forms.PictureBox()
         Me.lblProgramName = New System.Windows.Forms.Label()
         Me.btnMinimuz = New System.Windows.Forms.Button()
         Me.btnExit = New System.Windows.Forms.Button()
@@ -63,7 +63,7 @@ Partial Class frmClient
         Me.txtClientName = New System.Windows.Forms.TextBox()
         Me.txtClientCode = New System.Windows.Forms.TextBox()
         Me.pnlMain.SuspendLayout()
-        CType(Me.pictureBosdsx1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.panel149.SuspendLayout()
         CType(Me.dgvClient, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MenuStrip1.SuspendLayout()
@@ -74,7 +74,7 @@ Partial Class frmClient
         'pnlMain
         '
         Me.pnlMain.BackColor = System.Drawing.Color.Gray
-        Me.pnlMain.Controls.Add(Me.pictureBosdsx1)
+        Me.pnlMain.Controls.Add(Me.pictureBox1)
         Me.pnlMain.Controls.Add(Me.lblProgramName)
         Me.pnlMain.Controls.Add(Me.btnMinimuz)
         Me.pnlMain.Controls.Add(Me.btnExit)
@@ -84,19 +84,19 @@ Partial Class frmClient
         Me.pnlMain.Size = New System.Drawing.Size(1210, 35)
         Me.pnlMain.TabIndex = 63
         '
-        'pictureBosdsx1
+        'pictureBox1
         '
-        Me.pictureBosdsx1.BackColor = System.Drawing.Color.White
-        Me.pictureBosdsx1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.pictureBosdsx1.ErrorImage = Nothing
-        Me.pictureBosdsx1.Image = My.Resources.Resources.StoreManagement
-        Me.pictureBosdsx1.InitialImage = Nothing
-        Me.pictureBosdsx1.Location = New System.Drawing.Point(0, 0)
-        Me.pictureBosdsx1.Name = "pictureBosdsx1"
-        Me.pictureBosdsx1.Size = New System.Drawing.Size(40, 35)
-        Me.pictureBosdsx1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
-        Me.pictureBosdsx1.TabIndex = 8
-        Me.pictureBosdsx1.TabStop = False
+        Me.pictureBox1.BackColor = System.Drawing.Color.White
+        Me.pictureBox1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pictureBox1.ErrorImage = Nothing
+        Me.pictureBox1.Image = My.Resources.Resources.StoreManagement
+        Me.pictureBox1.InitialImage = Nothing
+        Me.pictureBox1.Location = New System.Drawing.Point(0, 0)
+        Me.pictureBox1.Name = "pictureBox1"
+        Me.pictureBox1.Size = New System.Drawing.Size(40, 35)
+        Me.pictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.pictureBox1.TabIndex = 8
+        Me.pictureBox1.TabStop = False
         '
         'lblProgramName
         '
@@ -532,7 +532,7 @@ Partial Class frmClient
         Me.Text = "بيانات العملاء"
         Me.pnlMain.ResumeLayout(False)
         Me.pnlMain.PerformLayout()
-        CType(Me.pictureBosdsx1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.panel149.ResumeLayout(False)
         Me.panel149.PerformLayout()
         CType(Me.dgvClient, System.ComponentModel.ISupportInitialize).EndInit()
@@ -584,5 +584,5 @@ Partial Class frmClient
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents pictureBosdsx1 As System.Windows.Forms.PictureBox
+    Private WithEvents pictureBox1 As System.Windows.Forms.PictureBox
 End Class
